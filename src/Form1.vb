@@ -30,7 +30,7 @@ Public Class Form1
         HtmlPanel6.Text = Pages(7)
 
         ' Fields are 0 the product name, 1 the install key, 2 the default path, 3 the shortcut
-        ' target and name joined by "*", and 4 the extra programs.
+        ' target and name joined by "*", and 4 the extra programs, also joined by "*".
         InstallSettings = Pages(8).Split("|"c)
         ' An empty key hides the key box, and an empty TextBox1 then matches it in the Install
         ' check.
@@ -195,7 +195,7 @@ Public Class Form1
             LabelMsgList.Add("LABEL3`Creating shortcut...")
             CreateShortCut(Split(InstallSettings(3), "*").ToList(0), My.Computer.FileSystem.SpecialDirectories.Desktop & "/" & Split(InstallSettings(3), "*").ToList(1))
             LabelMsgList.Add("LABEL3`Installing other requirements...")
-            For Each item In InstallSettings(4)
+            For Each item In InstallSettings(4).Split({"*"c}, StringSplitOptions.RemoveEmptyEntries)
                 Dim MilkShake As Process = Process.Start(CStr(item))
                 MilkShake.WaitForExit()
                 MilkShake = Nothing

@@ -53,6 +53,15 @@ Public Class WizardTests
     End Function
 
     ''' <summary>
+    ''' Installs into the location and closes the wizard once it shows the finished page.
+    ''' </summary>
+    Private Sub InstallAndClose()
+        Dim form As Form1 = Install()
+        WaitForPage(form, 4)
+        form.Close()
+    End Sub
+
+    ''' <summary>
     ''' Presses the button of the message box that the action opens.
     ''' </summary>
     Private Shared Sub Answer(button As String, action As Action)
@@ -88,5 +97,72 @@ Public Class WizardTests
         Assert.True(form.Panel2.Visible)
         Assert.False(form.KeyBox.Visible)
         form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub InstallCopiesTheFilesMakesTheShortcutAndSavesTheLocation()
+        InstallAndClose()
+        Assert.True(Directory.Exists(Path.Combine(Location, "docs")))
+        Assert.Equal("Sample App" & vbCrLf & "Thank you for installing Sample App." & vbCrLf, File.ReadAllText(Path.Combine(Location, "readme.txt")))
+        Assert.Equal("Open readme.txt to begin." & vbCrLf, File.ReadAllText(Path.Combine(Location, "docs", "guide.txt")))
+        Assert.Equal("C:\Program Files\Sample App\readme.txt", File.ReadAllText(Shortcut))
+        Assert.Equal(Location, Settings.Path)
+    End Sub
+
+    <Fact>
+    Public Sub WrongKeyStaysOnTheKeyPageAndWritesNothing()
+        Dim form As Form1 = Install("wrong")
+        Application.DoEvents()
+        Assert.Equal(1, form.TabControl1.SelectedIndex)
+        Assert.False(Directory.Exists(Location))
+        Assert.Equal("", Settings.Path)
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FileThatCannotBeWrittenEndsOnTheFailedPage()
+        Directory.CreateDirectory(Path.Combine(Location, "readme.txt"))
+        Dim form As Form1 = Install()
+        WaitForPage(form, 5)
+        Assert.Equal("", Settings.Path)
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub UninstallAnsweredNoKeepsAndYesRemovesWhatInstallMade()
+        InstallAndClose()
+        Dim form As Form1 = Start()
+        Assert.True(form.ToolStripButton6.Visible)
+        Answer("No", AddressOf form.ToolStripButton6.PerformClick)
+        Assert.Equal(0, form.TabControl1.SelectedIndex)
+        Assert.True(File.Exists(Path.Combine(Location, "readme.txt")))
+        Assert.True(File.Exists(Shortcut))
+        Assert.Equal(Location, Settings.Path)
+        Answer("Yes", AddressOf form.ToolStripButton6.PerformClick)
+        Assert.Equal(4, form.TabControl1.SelectedIndex)
+        Assert.False(Directory.Exists(Location))
+        Assert.False(File.Exists(Shortcut))
+        Assert.Equal("", Settings.Path)
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub UninstallOfAFolderAlreadyGoneEndsOnTheFailedPage()
+        InstallAndClose()
+        Directory.Delete(Location, True)
+        Dim form As Form1 = Start()
+        Answer("Yes", AddressOf form.ToolStripButton6.PerformClick)
+        Assert.Equal(5, form.TabControl1.SelectedIndex)
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub BackReturnsToTheWelcomePageAndExitCloses()
+        Dim form As Form1 = Start()
+        form.ToolStripButton5.PerformClick()
+        form.ToolStripButton3.PerformClick()
+        Assert.Equal(0, form.TabControl1.SelectedIndex)
+        form.ToolStripButton4.PerformClick()
+        Assert.True(form.IsDisposed)
     End Sub
 End Class
