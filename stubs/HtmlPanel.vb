@@ -28,12 +28,10 @@ Namespace HtmlRenderer
         ''' <summary>
         ''' Text with each closing block tag turned into a line break and every other tag left out.
         ''' </summary>
-        Public ReadOnly Property PlainText As String
-            Get
-                Dim lines As String = Regex.Replace(If(Text, ""), "</(h\d|p|div|li)>|<br\s*/?>", vbCrLf, RegexOptions.IgnoreCase)
-                Return Regex.Replace(lines, "<[^>]*>", "")
-            End Get
-        End Property
+        Private Function PlainText() As String
+            Dim lines As String = Regex.Replace(If(Text, ""), "</(h\d|p|div|li)>|<br\s*/?>", vbCrLf, RegexOptions.IgnoreCase)
+            Return Regex.Replace(lines, "<[^>]*>", "")
+        End Function
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
