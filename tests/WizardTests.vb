@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 Imports System.Windows.Forms
 Imports Microsoft.VisualBasic.FileIO
 Imports Xunit
@@ -116,6 +117,19 @@ Public Class WizardTests
         Assert.Equal(1, form.TabControl1.SelectedIndex)
         Assert.False(Directory.Exists(Location))
         Assert.Equal("", Settings.Path)
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ExtraProgramsRunOneByOneAndTheInstallFinishes()
+        Dim form As Form1 = Start()
+        Dim fields As String() = GetType(Form1).GetField("InstallSettings", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
+        fields(4) = "/bin/true*/bin/true"
+        form.ToolStripButton5.PerformClick()
+        form.TextBox2.Text = Location
+        form.ToolStripButton2.PerformClick()
+        WaitForPage(form, 4)
+        Assert.Equal(Location, Settings.Path)
         form.Close()
     End Sub
 
