@@ -95,10 +95,15 @@ Public Class Form1
         ' A wrong key leaves the wizard on this page with no message.
         If TextBox1.Text = InstallSettings(1) Then
             TabControl1.SelectedIndex += 1
-            If Not IO.Directory.Exists(TextBox2.Text) Then
-                IO.Directory.CreateDirectory(TextBox2.Text)
-            End If
-            BackgroundWorker1.RunWorkerAsync()
+            Try
+                If Not IO.Directory.Exists(TextBox2.Text) Then
+                    IO.Directory.CreateDirectory(TextBox2.Text)
+                End If
+                BackgroundWorker1.RunWorkerAsync()
+            Catch ex As Exception
+                ' A location that can't be made ends on the failed page, as a failed copy does.
+                TabControl1.SelectedIndex += 3
+            End Try
         End If
     End Sub
 

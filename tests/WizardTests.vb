@@ -134,9 +134,14 @@ Public Class WizardTests
     End Sub
 
     <Fact>
-    Public Sub FileThatCannotBeWrittenEndsOnTheFailedPage()
-        Directory.CreateDirectory(Path.Combine(Location, "readme.txt"))
+    Public Sub LocationOrFileThatCannotBeWrittenEndsOnTheFailedPage()
+        File.WriteAllText(Location, "")
         Dim form As Form1 = Install()
+        Assert.Equal(5, form.TabControl1.SelectedIndex)
+        form.Close()
+        File.Delete(Location)
+        Directory.CreateDirectory(Path.Combine(Location, "readme.txt"))
+        form = Install()
         WaitForPage(form, 5)
         Assert.Equal("", Settings.Path)
         form.Close()
