@@ -121,7 +121,22 @@ Public Class Form1
             ' same pages as install.
             TabControl1.SelectedIndex += 3
             Try
-                IO.Directory.Delete(My.Settings.Path, True)
+                ' Only what the payload's entries made goes, last first, so files inside a folder
+                ' go before it. A folder, and the install folder, go only once they are empty, so
+                ' the user's own files stay.
+                Dim Entries As String() = Split(Encoding.ASCII.GetString(My.Resources.Install), vbNewLine, 3, CompareMethod.Binary)(1).Split(","c)
+                Array.Reverse(Entries)
+                For Each Entry In Entries
+                    Dim Commands As String() = Entry.Split("|"c)
+                    If Commands(0).ToUpper = "FILE" Then
+                        IO.File.Delete(My.Settings.Path & "\" & Commands(2))
+                    ElseIf Commands(0).ToUpper = "FOLDER" AndAlso IO.Directory.GetFileSystemEntries(My.Settings.Path & "\" & Commands(1)).Length = 0 Then
+                        IO.Directory.Delete(My.Settings.Path & "\" & Commands(1))
+                    End If
+                Next
+                If IO.Directory.GetFileSystemEntries(My.Settings.Path).Length = 0 Then
+                    IO.Directory.Delete(My.Settings.Path)
+                End If
                 IO.File.Delete(My.Computer.FileSystem.SpecialDirectories.Desktop & "/" & Split(InstallSettings(3), "*").ToList(1))
                 My.Settings.Reset()
                 TabControl1.SelectedIndex += 1

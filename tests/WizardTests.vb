@@ -166,6 +166,18 @@ Public Class WizardTests
     End Sub
 
     <Fact>
+    Public Sub UninstallKeepsTheUsersOwnFilesInTheFolder()
+        Directory.CreateDirectory(Location)
+        File.WriteAllText(Path.Combine(Location, "notes.txt"), "mine")
+        InstallAndClose()
+        Dim form As Form1 = Start()
+        Answer("Yes", AddressOf form.ToolStripButton6.PerformClick)
+        Assert.Equal(4, form.TabControl1.SelectedIndex)
+        Assert.Equal({Path.Combine(Location, "notes.txt")}, Directory.GetFileSystemEntries(Location))
+        form.Close()
+    End Sub
+
+    <Fact>
     Public Sub UninstallOfAFolderAlreadyGoneEndsOnTheFailedPage()
         InstallAndClose()
         Directory.Delete(Location, True)
