@@ -203,7 +203,9 @@ Public Class Form1
                         BytesHolder.Add(ba(i + BytesUseded + TotalLength))
                         ' The worker thread queues label text instead of setting Label3 directly,
                         ' and the timer applies it on the UI thread.
-                        LabelMsgList.Add("LABEL3`Copied (" & ((i + BytesUseded) \ 1024).ToString() & " / " & ((ba.Length - TotalLength) \ 1024).ToString() & " KB)...")
+                        SyncLock LabelMsgList
+                            LabelMsgList.Add("LABEL3`Copied (" & ((i + BytesUseded) \ 1024).ToString() & " / " & ((ba.Length - TotalLength) \ 1024).ToString() & " KB)...")
+                        End SyncLock
                         Thread.Sleep(0)
                     Next
                     BytesUseded += Commands(1)
@@ -212,9 +214,13 @@ Public Class Form1
                     IO.Directory.CreateDirectory(InstallSettings(2) & "\" & Commands(1))
                 End If
             Next
-            LabelMsgList.Add("LABEL3`Creating shortcut...")
+            SyncLock LabelMsgList
+                LabelMsgList.Add("LABEL3`Creating shortcut...")
+            End SyncLock
             CreateShortCut(Split(InstallSettings(3), "*").ToList(0), My.Computer.FileSystem.SpecialDirectories.Desktop & "/" & Split(InstallSettings(3), "*").ToList(1))
-            LabelMsgList.Add("LABEL3`Installing other requirements...")
+            SyncLock LabelMsgList
+                LabelMsgList.Add("LABEL3`Installing other requirements...")
+            End SyncLock
             For Each item In InstallSettings(4).Split({"*"c}, StringSplitOptions.RemoveEmptyEntries)
                 Dim MilkShake As Process = Process.Start(CStr(item))
                 MilkShake.WaitForExit()
@@ -248,14 +254,16 @@ Public Class Form1
     End Sub
 
     Private Sub LabelMsgListQueue_Tick(sender As System.Object, e As System.EventArgs) Handles LabelMsgListQueue.Tick
-        For i As Integer = 0 To LabelMsgList.Count - 1
-            Dim Message As String = LabelMsgList(i)
-            Dim Commands As String() = Split(Message, "`")
-            If Commands(0).ToUpper = "LABEL3" Then
-                Label3.Text = Commands(1)
-            End If
-        Next
-        LabelMsgList.Clear()
+        SyncLock LabelMsgList
+            For i As Integer = 0 To LabelMsgList.Count - 1
+                Dim Message As String = LabelMsgList(i)
+                Dim Commands As String() = Split(Message, "`")
+                If Commands(0).ToUpper = "LABEL3" Then
+                    Label3.Text = Commands(1)
+                End If
+            Next
+            LabelMsgList.Clear()
+        End SyncLock
     End Sub
 
 End Class
