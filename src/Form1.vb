@@ -15,23 +15,23 @@ Public Class Form1
         Dim ba As Byte() = My.Resources.Install
         ' The first line holds the number of text lines. With a limit of that count plus one,
         ' Split leaves the rest of the resource, the file bytes, in the last element, which is not
-        ' added to Pages.
-        Dim BytesUsed As Integer = CInt(Split(Encoding.ASCII.GetString(My.Resources.Install), vbNewLine, 2, CompareMethod.Binary).ToList(0))
-        Dim tmp As String() = Split(Encoding.ASCII.GetString(My.Resources.Install), vbNewLine, BytesUsed + 1, CompareMethod.Binary)
-        Dim Pages As New List(Of String)
-        For i As Integer = 0 To tmp.Length - 2
-            Pages.Add(tmp(i))
+        ' added to TextLines.
+        Dim LineCount As Integer = CInt(Split(Encoding.ASCII.GetString(My.Resources.Install), vbNewLine, 2, CompareMethod.Binary).ToList(0))
+        Dim Parts As String() = Split(Encoding.ASCII.GetString(My.Resources.Install), vbNewLine, LineCount + 1, CompareMethod.Binary)
+        Dim TextLines As New List(Of String)
+        For i As Integer = 0 To Parts.Length - 2
+            TextLines.Add(Parts(i))
         Next
-        HtmlPanel1.Text = Pages(2)
-        HtmlPanel2.Text = Pages(3)
-        HtmlPanel3.Text = Pages(4)
-        HtmlPanel4.Text = Pages(5)
-        HtmlPanel5.Text = Pages(6)
-        HtmlPanel6.Text = Pages(7)
+        HtmlPanel1.Text = TextLines(2)
+        HtmlPanel2.Text = TextLines(3)
+        HtmlPanel3.Text = TextLines(4)
+        HtmlPanel4.Text = TextLines(5)
+        HtmlPanel5.Text = TextLines(6)
+        HtmlPanel6.Text = TextLines(7)
 
         ' Fields are 0 the product name, 1 the install key, 2 the default path, 3 the shortcut
         ' target and name joined by "*", and 4 the extra programs, also joined by "*".
-        InstallSettings = Pages(8).Split("|"c)
+        InstallSettings = TextLines(8).Split("|"c)
         ' An empty key hides the key box, and an empty TextBox1 then matches it in the Install
         ' check.
         If InstallSettings(1) = "" Then
@@ -176,39 +176,39 @@ Public Class Form1
     Private Sub BackgroundWorker1_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Try
             Dim Commands As String() = {}
-            Dim BytesUseded As Integer = 0
+            Dim BytesUsed As Integer = 0
             Dim ba As Byte() = My.Resources.Install
-            Dim BytesUsed As Integer = CInt(Split(Encoding.ASCII.GetString(ba), vbNewLine, 2, CompareMethod.Binary).ToList(0))
-            Dim tmp As String() = Split(Encoding.ASCII.GetString(ba), vbNewLine, BytesUsed + 1, CompareMethod.Binary)
-            Dim Pages As New List(Of String)
-            For i As Integer = 0 To tmp.Length - 2
-                Pages.Add(tmp(i))
+            Dim LineCount As Integer = CInt(Split(Encoding.ASCII.GetString(ba), vbNewLine, 2, CompareMethod.Binary).ToList(0))
+            Dim Parts As String() = Split(Encoding.ASCII.GetString(ba), vbNewLine, LineCount + 1, CompareMethod.Binary)
+            Dim TextLines As New List(Of String)
+            For i As Integer = 0 To Parts.Length - 2
+                TextLines.Add(Parts(i))
             Next
             ' File data starts right after the text lines. Each line's ASCII bytes count, plus 2
             ' for its CR LF. Lines "3" and "abc" give 2*2 + 1 + 3 = 8, so the first file byte is
             ' at offset 8. This holds only while every text character is one ASCII byte.
-            Dim TotalLength As Integer = Pages.Count * 2
-            For Each item In Pages
+            Dim TotalLength As Integer = TextLines.Count * 2
+            For Each item In TextLines
                 TotalLength += Encoding.ASCII.GetBytes(item).Length
             Next
-            ' Pages(1) holds comma-separated "FILE|size|name" and "FOLDER|name" entries. FILE
+            ' TextLines(1) holds comma-separated "FILE|size|name" and "FOLDER|name" entries. FILE
             ' entries read the payload one after another, so their order and sizes must match the
             ' bytes exactly.
-            For Each tmp2 In Pages(1).Split(","c)
-                Commands = tmp2.Split("|"c)
+            For Each Entry In TextLines(1).Split(","c)
+                Commands = Entry.Split("|"c)
                 If Commands(0).ToUpper = "FILE" Then
                     Dim BytesHolder As New List(Of Byte)()
                     ' The offset is the text length plus the sizes of all earlier FILE entries.
                     For i As Integer = 0 To CInt(Commands(1)) - 1
-                        BytesHolder.Add(ba(i + BytesUseded + TotalLength))
+                        BytesHolder.Add(ba(i + BytesUsed + TotalLength))
                         ' The worker thread queues label text instead of setting Label3 directly,
                         ' and the timer applies it on the UI thread.
                         SyncLock LabelMsgList
-                            LabelMsgList.Add("LABEL3`Copied (" & ((i + BytesUseded) \ 1024).ToString() & " / " & ((ba.Length - TotalLength) \ 1024).ToString() & " KB)...")
+                            LabelMsgList.Add("LABEL3`Copied (" & ((i + BytesUsed) \ 1024).ToString() & " / " & ((ba.Length - TotalLength) \ 1024).ToString() & " KB)...")
                         End SyncLock
                         Thread.Sleep(0)
                     Next
-                    BytesUseded += Commands(1)
+                    BytesUsed += Commands(1)
                     IO.File.WriteAllBytes(InstallSettings(2) & "\" & Commands(2), BytesHolder.ToArray)
                 ElseIf Commands(0).ToUpper = "FOLDER" Then
                     IO.Directory.CreateDirectory(InstallSettings(2) & "\" & Commands(1))
@@ -222,9 +222,9 @@ Public Class Form1
                 LabelMsgList.Add("LABEL3`Installing other requirements...")
             End SyncLock
             For Each item In InstallSettings(4).Split({"*"c}, StringSplitOptions.RemoveEmptyEntries)
-                Dim MilkShake As Process = Process.Start(CStr(item))
-                MilkShake.WaitForExit()
-                MilkShake = Nothing
+                Dim ExtraProgram As Process = Process.Start(CStr(item))
+                ExtraProgram.WaitForExit()
+                ExtraProgram = Nothing
             Next
             ' The path is saved only after every step succeeds, and a saved path is what shows the
             ' uninstall button.
