@@ -12,11 +12,10 @@ Public Class Form1
     Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' A 1x1 tab size hides the headers, so only the buttons change pages.
         TabControl1.ItemSize = New Size(1, 1)
-        Dim ba As Byte() = My.Resources.Install
         ' The first line holds the number of text lines. With a limit of that count plus one,
         ' Split leaves the rest of the resource, the file bytes, in the last element, which is not
         ' added to TextLines.
-        Dim LineCount As Integer = CInt(Split(Encoding.ASCII.GetString(My.Resources.Install), vbNewLine, 2, CompareMethod.Binary).ToList(0))
+        Dim LineCount As Integer = CInt(Split(Encoding.ASCII.GetString(My.Resources.Install), vbNewLine, 2, CompareMethod.Binary)(0))
         Dim Parts As String() = Split(Encoding.ASCII.GetString(My.Resources.Install), vbNewLine, LineCount + 1, CompareMethod.Binary)
         Dim TextLines As New List(Of String)
         For i As Integer = 0 To Parts.Length - 2
@@ -43,7 +42,6 @@ Public Class Form1
         Text = Text & InstallSettings(0)
 
         TextBox2.Text = InstallSettings(2)
-        ba = {}
 
         If My.Settings.Path = "" Then
             ToolStripButton6.Visible = False
@@ -137,7 +135,7 @@ Public Class Form1
                 If IO.Directory.GetFileSystemEntries(My.Settings.Path).Length = 0 Then
                     IO.Directory.Delete(My.Settings.Path)
                 End If
-                IO.File.Delete(My.Computer.FileSystem.SpecialDirectories.Desktop & "/" & Split(InstallSettings(3), "*").ToList(1))
+                IO.File.Delete(My.Computer.FileSystem.SpecialDirectories.Desktop & "/" & Split(InstallSettings(3), "*")(1))
                 My.Settings.Reset()
                 TabControl1.SelectedIndex += 1
             Catch ex As Exception
@@ -178,7 +176,7 @@ Public Class Form1
             Dim Commands As String() = {}
             Dim BytesUsed As Integer = 0
             Dim ba As Byte() = My.Resources.Install
-            Dim LineCount As Integer = CInt(Split(Encoding.ASCII.GetString(ba), vbNewLine, 2, CompareMethod.Binary).ToList(0))
+            Dim LineCount As Integer = CInt(Split(Encoding.ASCII.GetString(ba), vbNewLine, 2, CompareMethod.Binary)(0))
             Dim Parts As String() = Split(Encoding.ASCII.GetString(ba), vbNewLine, LineCount + 1, CompareMethod.Binary)
             Dim TextLines As New List(Of String)
             For i As Integer = 0 To Parts.Length - 2
@@ -217,14 +215,13 @@ Public Class Form1
             SyncLock LabelMsgList
                 LabelMsgList.Add("LABEL3`Creating shortcut...")
             End SyncLock
-            CreateShortCut(Split(InstallSettings(3), "*").ToList(0), My.Computer.FileSystem.SpecialDirectories.Desktop & "/" & Split(InstallSettings(3), "*").ToList(1))
+            CreateShortCut(Split(InstallSettings(3), "*")(0), My.Computer.FileSystem.SpecialDirectories.Desktop & "/" & Split(InstallSettings(3), "*")(1))
             SyncLock LabelMsgList
                 LabelMsgList.Add("LABEL3`Installing other requirements...")
             End SyncLock
             For Each item In InstallSettings(4).Split({"*"c}, StringSplitOptions.RemoveEmptyEntries)
-                Dim ExtraProgram As Process = Process.Start(CStr(item))
+                Dim ExtraProgram As Process = Process.Start(item)
                 ExtraProgram.WaitForExit()
-                ExtraProgram = Nothing
             Next
             ' The path is saved only after every step succeeds, and a saved path is what shows the
             ' uninstall button.
